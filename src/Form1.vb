@@ -43,8 +43,7 @@ Public Class Form1
             n = 0
             For j = i + 1 To 7
                 If t(i) = t(j) Then
-                    ' For i = 1 this compares with t(0), which is never filled and stays 0.
-                    If t(i) <> t(i - 1) Then
+                    If i = 1 OrElse t(i) <> t(i - 1) Then
                         ListBox3.Items.Add("   t(" & j & ")  =  " & t(j)) : n = n + 1
                     End If
                 End If
