@@ -23,7 +23,7 @@ Public Class Form1
         ' z holds whole values only; "/" divides as floating point, so z = 10 gives 1.43.
         z1 = (z / 7)
         ListBox1.Items.Add("")
-        ListBox1.Items.Add("средняя температура недели: " & Format(z1, "###.##"))
+        ListBox1.Items.Add("средняя температура недели: " & Format(z1, "##0.##"))
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -43,7 +43,7 @@ Public Class Form1
             n = 0
             For j = i + 1 To 7
                 If t(i) = t(j) Then
-                    If i = 1 OrElse t(i) <> t(i - 1) Then
+                    If Array.IndexOf(t, t(i), 1) = i Then
                         ListBox3.Items.Add("   t(" & j & ")  =  " & t(j)) : n = n + 1
                     End If
                 End If

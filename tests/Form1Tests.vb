@@ -46,7 +46,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Button4ListsTheMatchesThenTheDayAndSkipsADayEqualToTheDayBefore()
+    Public Sub Button4ListsTheMatchesThenTheDayAndSkipsADayEqualToAnEarlierDay()
         Dim f = Shown(0, 3, 0, 7, -1, 4, 8)
         f.Button4.PerformClick()
         Assert.Equal({"   t(3)  =  0", "   t(1)  =  0"}, Lines(f, "ListBox3"))
@@ -54,6 +54,10 @@ Public Class Form1Tests
         f = Shown(1, 2, 2, -3, 0, 5, 2)
         f.Button4.PerformClick()
         Assert.Equal({"   t(3)  =  2", "   t(7)  =  2", "   t(2)  =  2"}, Lines(f, "ListBox3"))
+        f.Close()
+        f = Shown(2, 5, 2, 2, 1, 5, 3)
+        f.Button4.PerformClick()
+        Assert.Equal({"   t(3)  =  2", "   t(4)  =  2", "   t(1)  =  2", "   t(6)  =  5", "   t(2)  =  5"}, Lines(f, "ListBox3"))
         f.Close()
     End Sub
 
